@@ -12,6 +12,10 @@ Public Class Form1
     Private Sub ConvertButton_Click(sender As Object, e As EventArgs) Handles ConvertButton.Click
         On Error Resume Next
         OriginalOffset = CLng("&h" & OffsetBox.Text)
+        If Err.Number <> 0 Then
+            MsgBox("That's not a hex offset, so nothing was converted.")
+            Exit Sub
+        End If
         If typeIsText = True Then
             Console.Beep(1318, 30)
         Else

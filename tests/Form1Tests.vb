@@ -27,14 +27,24 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub TextThatIsNotHexKeepsTheOffsetUsedBefore()
-        Convert("1A2B3")
-        Assert.Equal("[A3 A2]", Convert("Offset"))
-        Assert.Equal("[A3 A2]", Convert(""))
+    Public Sub TextThatIsNotHexIsNotConvertedButToldOf()
+        Assert.True(OpensAMessage(Sub() Convert("Offset")))
+        Assert.Equal("[XX XX]", Form.Controls("PointerLabel").Text)
+        CType(Form.Controls("RadioButton2"), RadioButton).Checked = True
+        Convert("2C123")
+        Assert.True(OpensAMessage(Sub() Convert("2C12G")))
+        Assert.Equal("[13 41]", Form.Controls("PointerLabel").Text)
+        Assert.Equal("1341", Clipboard.GetText())
     End Sub
 
     <Fact>
     Public Sub PointerLabelClickShowsWhereTheTablesStart()
+        Assert.True(OpensAMessage(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(Form.Controls("PointerLabel"), {EventArgs.Empty})))
+    End Sub
+
+    ' Runs the action, closing the message it opens; tells whether one opened.
+    Private Function OpensAMessage(action As Action) As Boolean
         Dim opened As Form = Nothing
         Dim closer As New Timer With {.Interval = 200}
         AddHandler closer.Tick,
@@ -45,9 +55,8 @@ Public Class Form1Tests
                 If opened IsNot Nothing Then closer.Stop() : opened.Close()
             End Sub
         closer.Start()
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-            Invoke(Form.Controls("PointerLabel"), {EventArgs.Empty})
+        action()
         closer.Stop()
-        Assert.NotNull(opened)
-    End Sub
+        Return opened IsNot Nothing
+    End Function
 End Class
