@@ -27,7 +27,7 @@ Partial Class Form1
         Me.PointerLabel = New System.Windows.Forms.Label()
         Me.HeaderBox = New System.Windows.Forms.TextBox()
         Me.DialogRB = New System.Windows.Forms.RadioButton()
-        Me.RadioButton2 = New System.Windows.Forms.RadioButton()
+        Me.NamesRB = New System.Windows.Forms.RadioButton()
         Me.SuspendLayout()
         '
         'ConvertButton
@@ -83,16 +83,16 @@ Partial Class Form1
         Me.DialogRB.Text = "Dialog"
         Me.DialogRB.UseVisualStyleBackColor = True
         '
-        'RadioButton2
+        'NamesRB
         '
-        Me.RadioButton2.AutoSize = True
-        Me.RadioButton2.Location = New System.Drawing.Point(84, 67)
-        Me.RadioButton2.Name = "RadioButton2"
-        Me.RadioButton2.Size = New System.Drawing.Size(138, 17)
-        Me.RadioButton2.TabIndex = 6
-        Me.RadioButton2.TabStop = True
-        Me.RadioButton2.Text = "Item/Enemy/PSI names"
-        Me.RadioButton2.UseVisualStyleBackColor = True
+        Me.NamesRB.AutoSize = True
+        Me.NamesRB.Location = New System.Drawing.Point(84, 67)
+        Me.NamesRB.Name = "NamesRB"
+        Me.NamesRB.Size = New System.Drawing.Size(138, 17)
+        Me.NamesRB.TabIndex = 6
+        Me.NamesRB.TabStop = True
+        Me.NamesRB.Text = "Item/Enemy/PSI names"
+        Me.NamesRB.UseVisualStyleBackColor = True
         '
         'Form1
         '
@@ -101,7 +101,7 @@ Partial Class Form1
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.ClientSize = New System.Drawing.Size(234, 92)
         Me.Controls.Add(Me.OffsetBox)
-        Me.Controls.Add(Me.RadioButton2)
+        Me.Controls.Add(Me.NamesRB)
         Me.Controls.Add(Me.DialogRB)
         Me.Controls.Add(Me.HeaderBox)
         Me.Controls.Add(Me.PointerLabel)
@@ -120,6 +120,6 @@ Partial Class Form1
     Friend WithEvents PointerLabel As System.Windows.Forms.Label
     Friend WithEvents HeaderBox As System.Windows.Forms.TextBox
     Friend WithEvents DialogRB As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents NamesRB As System.Windows.Forms.RadioButton
 
 End Class

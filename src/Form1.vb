@@ -37,11 +37,11 @@ Public Class Form1
         Clipboard.SetText(TrimmedLeft & TrimmedRight)
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles DialogRB.CheckedChanged
+    Private Sub DialogRB_CheckedChanged(sender As Object, e As EventArgs) Handles DialogRB.CheckedChanged
         typeIsText = True
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton2.CheckedChanged
+    Private Sub NamesRB_CheckedChanged(sender As Object, e As EventArgs) Handles NamesRB.CheckedChanged
         typeIsText = False
     End Sub
 

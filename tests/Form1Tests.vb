@@ -20,7 +20,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub NamesModeAddsEightThousandHex()
-        CType(Form.Controls("RadioButton2"), RadioButton).Checked = True
+        CType(Form.Controls("NamesRB"), RadioButton).Checked = True
         Assert.Equal("[13 41]", Convert("2C123"))
         CType(Form.Controls("DialogRB"), RadioButton).Checked = True
         Assert.Equal("[13 C1]", Convert("2C123"))
@@ -30,7 +30,7 @@ Public Class Form1Tests
     Public Sub TextThatIsNotHexIsNotConvertedButToldOf()
         Assert.True(OpensAMessage(Sub() Convert("Offset")))
         Assert.Equal("[XX XX]", Form.Controls("PointerLabel").Text)
-        CType(Form.Controls("RadioButton2"), RadioButton).Checked = True
+        CType(Form.Controls("NamesRB"), RadioButton).Checked = True
         Convert("2C123")
         Assert.True(OpensAMessage(Sub() Convert("2C12G")))
         Assert.Equal("[13 41]", Form.Controls("PointerLabel").Text)
